@@ -1,15 +1,16 @@
 #!/usr/bin/env bash
 # Builds the site and serves it on 127.0.0.1:$PORT (default 8080) with nginx in front of
-# mono-fastcgi-server4 (on 127.0.0.1:$FASTCGI_PORT, default 9000). `./start.sh stop` stops both.
+# mono-fastcgi-server4 (on 127.0.0.1:$FASTCGI_PORT, default 9000); creates the database from
+# src/App_Data/Laundry.sql when there is none. Stops what it started before;
+# `./start.sh stop` only stops it.
 cd "$(dirname "$0")"
 root=$PWD run=$PWD/.run
 PORT=${PORT:-8080} FASTCGI_PORT=${FASTCGI_PORT:-9000}
-if [ "${1:-}" = stop ]; then
-    kill $(cat "$run"/*.pid 2>/dev/null) 2>/dev/null
-    rm -f "$run"/*.pid
-    exit 0
-fi
+kill $(cat "$run"/*.pid 2>/dev/null) 2>/dev/null && sleep 1
+rm -f "$run"/*.pid
+[ "${1:-}" = stop ] && exit 0
 dotnet build src/App.vbproj -nologo -v:q || exit 1
+[ -f src/App_Data/Laundry.db ] || sqlite3 src/App_Data/Laundry.db < src/App_Data/Laundry.sql || exit 1
 mkdir -p "$run"
 cat > "$run/nginx.conf" <<CONF
 pid $run/nginx.pid;
@@ -38,4 +39,4 @@ echo $! > "$run/fastcgi.pid"
 nginx -p "$run" -c "$run/nginx.conf" || exit 1
 page="http://127.0.0.1:$PORT/Laundry/Reports/ReportForm.aspx"
 for i in $(seq 60); do curl -sf -o /dev/null "$page" && break; sleep 1; done
-echo "The site is at $page"
+echo "The site is at $page?Report=CollectionReport"

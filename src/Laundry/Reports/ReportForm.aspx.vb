@@ -47,6 +47,70 @@ Public Class Laundry_Reports_ReportForm
     Protected WithEvents btnClose As HtmlInputButton
     Protected WithEvents form1 As HtmlForm
 
+    ' Opens the form of the report that the query string names, with the criteria that it takes.
+    Private Sub Page_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        If IsPostBack Then Return
+        ClientScript.RegisterClientScriptBlock(Me.GetType(), "ReportSettings", String.Format("var MinDate = '{0}', MaxDate = '{1}';",
+            ConfigurationManager.AppSettings("ReportMinDate"), ConfigurationManager.AppSettings("ReportMaxDate")), True)
+        Dim reports As DataTable = Execute("SELECT * FROM Reports WHERE ReportId = ?", Request.QueryString("Report"))
+        If reports.Rows.Count = 0 Then Return
+        Dim report As DataRow = reports.Rows(0)
+        lblbaner.InnerText = report("Title")
+        ShowSection(divdate, report("HasDateRange") = 1)
+        RowforPendingUI.Visible = report("HasPendingOnly") = 1
+        Dim hasList As Boolean = Not IsDBNull(report("List1Name")) OrElse Not IsDBNull(report("List2Name"))
+        ShowSection(divCombo1, hasList)
+        ShowSection(divTextBox, Not hasList AndAlso (Not IsDBNull(report("TextName")) OrElse Not IsDBNull(report("Text1Name"))))
+        ShowSection(grdcriteria1, Not IsDBNull(report("Grid1Name")))
+        ShowSection(gridcriteria2, Not IsDBNull(report("Grid2Name")))
+        hidComboname1.Value = report("List1Name").ToString()
+        hidTextBox.Value = report("TextName").ToString()
+        hidComboname2.Value = report("List2Name").ToString()
+        hidTextBox1.Value = report("Text1Name").ToString()
+        hidgridname.Value = report("Grid1Name").ToString()
+        hidgridname2.Value = report("Grid2Name").ToString()
+        lblTbl1.Text = hidComboname1.Value
+        lblText.Text = hidTextBox.Value
+        lblTbl2.Text = hidComboname2.Value
+        lblTextHide.Text = hidTextBox.Value
+        lblText1.Text = hidTextBox1.Value
+        Fill(ddlTbl1, report("List1Query"))
+        Fill(ddlTbl2, report("List2Query"))
+        Fill(grdList, report("Grid1Query"))
+        Fill(grdList1, report("Grid2Query"))
+    End Sub
+
+    Private Shared Sub ShowSection(ByVal section As HtmlGenericControl, ByVal show As Boolean)
+        If show Then
+            section.Style("display") = "block"
+            section.Style("visibility") = "visible"
+        End If
+    End Sub
+
+    ' Binds a list or a grid to the rows (valuefield, displayfield) of its query.
+    Private Sub Fill(ByVal control As Object, ByVal query As Object)
+        If IsDBNull(query) Then Return
+        If TypeOf control Is ListControl Then
+            control.DataTextField = "displayfield"
+            control.DataValueField = "valuefield"
+        End If
+        control.DataSource = Execute(query)
+        control.DataBind()
+    End Sub
+
+    ' Runs SQL on the reports' database, its values bound to its ? parameters in order.
+    Private Shared Function Execute(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Using connection As New SqliteConnection(ConfigurationManager.ConnectionStrings("Laundry").ConnectionString),
+              adapter As New SqliteDataAdapter(sql, connection)
+            For Each value As Object In values
+                adapter.SelectCommand.Parameters.Add(New SqliteParameter() With {.Value = value})
+            Next
+            Dim table As New DataTable()
+            adapter.Fill(table)
+            Return table
+        End Using
+    End Function
+
     Protected Function GrdHead() As String
         Return hidgridname.Value
     End Function
