@@ -36,7 +36,7 @@ Public Class PageTests
         Assert.Contains("id=""chkPending""", collection)
         Assert.Contains("<option value=""L02"">City Centre Store</option>", collection)
         Assert.Contains("id=""hidComboname2"" type=""hidden"" style=""width: 13px"" value=""Customer""", collection)
-        Assert.Contains("var MinDate = '01/01/2020', MaxDate = '31/12/2030';", collection)
+        Assert.Contains("var MinDate = '01/01/2020', MaxDate = '31/12/2030', ReportServer = '/ReportServer/';", collection)
 
         Dim garments As String = Fetch("?Report=GarmentStatusReport")
         Assert.Contains("<label id=""lblbaner"">Garment Status Report</label>", garments)

@@ -77,7 +77,7 @@ Namespace ASP
             parser.AddParsedSubObject(styleLink)
             themeLink = __BuildControl__control4()
             parser.AddParsedSubObject(themeLink)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(525, 2947, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(525, 2954, True))
             Return head
         End Function
 
@@ -190,22 +190,22 @@ Namespace ASP
             Dim saveButton As HtmlInputSubmit
             Dim cancelButton As HtmlInputButton
             Dim parser As IParserAccessor = __ctrl
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(3740, 1132, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(3747, 1132, True))
             scheduleTime = __BuildControltxtScheduleTime()
             parser.AddParsedSubObject(scheduleTime)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(5065, 410, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(5072, 410, True))
             requestUrl = __BuildControltxtRequestUrl()
             parser.AddParsedSubObject(requestUrl)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(5665, 406, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(5672, 406, True))
             mailTo = __BuildControltxtMailTo()
             parser.AddParsedSubObject(mailTo)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(6155, 406, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(6162, 406, True))
             mailCc = __BuildControltxtMailCc()
             parser.AddParsedSubObject(mailCc)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(6644, 407, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(6651, 407, True))
             mailBcc = __BuildControltxtMailBcc()
             parser.AddParsedSubObject(mailBcc)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(7135, 224, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(7142, 224, True))
             saveButton = __BuildControlbtnSave()
             parser.AddParsedSubObject(saveButton)
             parser.AddParsedSubObject(New LiteralControl("&nbsp;" & vbCrLf & "                                    "))
@@ -320,13 +320,13 @@ Namespace ASP
             Dim table2Label As Label
             Dim table2List As DropDownList
             Dim parser As IParserAccessor = div
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(8977, 362, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(8984, 362, True))
             table1Label = __BuildControllblTbl1()
             parser.AddParsedSubObject(table1Label)
             parser.AddParsedSubObject(New LiteralControl("&nbsp;" & vbCrLf & "                                                        </td>" & vbCrLf & "                                                        <td align=""left"" style=""width: 35%; height: 25px;"">" & vbCrLf & "                                                            "))
             table1List = __BuildControlddlTbl1()
             parser.AddParsedSubObject(table1List)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(9692, 232, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(9699, 232, True))
             textLabel = __BuildControllblText()
             parser.AddParsedSubObject(textLabel)
             parser.AddParsedSubObject(New LiteralControl("&nbsp;" & vbCrLf & "                                                        </td>" & vbCrLf & "                                                        <td align=""left"" style=""width: 35%; height: 25px;"">" & vbCrLf & "                                                            "))
@@ -335,7 +335,7 @@ Namespace ASP
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        </td>" & vbCrLf & "                                                         <td align=""right"" style=""width: 10%; height: 25px;visibility:hidden;"">" & vbCrLf & "                                                            "))
             table2Label = __BuildControllblTbl2()
             parser.AddParsedSubObject(table2Label)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(10538, 229, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(10545, 229, True))
             table2List = __BuildControlddlTbl2()
             parser.AddParsedSubObject(table2List)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        </td>" & vbCrLf & "                                                    </tr>" & vbCrLf & "                                                </table>" & vbCrLf & "                                            "))
@@ -438,13 +438,13 @@ Namespace ASP
             Dim toDate As HtmlInputText
             Dim pendingRow As HtmlTableRow
             Dim parser As IParserAccessor = div
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(11248, 668, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(11255, 668, True))
             fromDate = __BuildControltxtfrm()
             parser.AddParsedSubObject(fromDate)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(12130, 537, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(12137, 537, True))
             toDate = __BuildControltxtto()
             parser.AddParsedSubObject(toDate)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(12879, 173, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(12886, 173, True))
             pendingRow = __BuildControlRowforPendingUI()
             parser.AddParsedSubObject(pendingRow)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                </table>" & vbCrLf & "                                            "))
@@ -498,7 +498,7 @@ Namespace ASP
             Dim text1Label As Label
             Dim value1Box As TextBox
             Dim parser As IParserAccessor = div
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(14078, 359, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(14085, 359, True))
             hideLabel = __BuildControllblTextHide()
             parser.AddParsedSubObject(hideLabel)
             parser.AddParsedSubObject(New LiteralControl("&nbsp;" & vbCrLf & "                                                        </td>" & vbCrLf & "                                                        <td align=""left"" style=""width: 35%; height: 25px;"">" & vbCrLf & "                                                            "))
@@ -703,7 +703,7 @@ Namespace ASP
             CType(div, IAttributeAccessor).SetAttribute("style", "display: none; visibility: hidden; width: 45%; text-align: right;" & vbCrLf & "                                                float: left; padding: 5px; border: 1px solid #ccc; background-color: #EEEEEE;" & vbCrLf & "                                                margin: 20px 7px 7px 7px;")
             Dim criteriaDiv As HtmlGenericControl
             Dim parser As IParserAccessor = div
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(15952, 49, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(15959, 49, True))
             criteriaDiv = __BuildControlcriteria1()
             parser.AddParsedSubObject(criteriaDiv)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
@@ -922,7 +922,7 @@ Namespace ASP
             Dim searchImage As HtmlImage
             Dim criteriaDiv As HtmlGenericControl
             Dim parser As IParserAccessor = div
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(19638, 53, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(19645, 53, True))
             searchImage = __BuildControlimg2()
             parser.AddParsedSubObject(searchImage)
             parser.AddParsedSubObject(New LiteralControl("</a>" & vbCrLf & "                                                "))
@@ -1044,10 +1044,10 @@ Namespace ASP
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
             panel = __BuildControlUpdatePanel()
             parser.AddParsedSubObject(panel)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(8089, 383, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(8096, 383, True))
             banerLabel = __BuildControllblbaner()
             parser.AddParsedSubObject(banerLabel)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(8603, 184, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(8610, 184, True))
             comboDiv = __BuildControldivCombo1()
             parser.AddParsedSubObject(comboDiv)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                           " & vbCrLf & "                                            "))
@@ -1062,7 +1062,7 @@ Namespace ASP
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
             criteria2Div = __BuildControlgridcriteria2()
             parser.AddParsedSubObject(criteria2Div)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(23436, 183, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(23443, 183, True))
             gridName2Hidden = __BuildControlhidgridname2()
             parser.AddParsedSubObject(gridName2Hidden)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        "))
@@ -1086,7 +1086,7 @@ Namespace ASP
             parser.AddParsedSubObject(New LiteralControl("&nbsp;" & vbCrLf & "                                                        "))
             closeButton = __BuildControlbtnClose()
             parser.AddParsedSubObject(closeButton)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(24690, 150, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(24697, 150, True))
             Return pageForm
         End Function
 

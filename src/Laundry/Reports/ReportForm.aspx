@@ -15,7 +15,7 @@
 
         function validate() {
             var Mindate = MinDate.split("/");
-            var Maxdate = MaxDate.split("/");
+            var Maxdate = window.MaxDate.split("/");
 
             var newdate = new Date();
             var mm = newdate.getMonth() + 1;

@@ -50,8 +50,10 @@ Public Class Laundry_Reports_ReportForm
     ' Opens the form of the report that the query string names, with the criteria that it takes.
     Private Sub Page_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         If IsPostBack Then Return
-        ClientScript.RegisterClientScriptBlock(Me.GetType(), "ReportSettings", String.Format("var MinDate = '{0}', MaxDate = '{1}';",
-            ConfigurationManager.AppSettings("ReportMinDate"), ConfigurationManager.AppSettings("ReportMaxDate")), True)
+        ClientScript.RegisterClientScriptBlock(Me.GetType(), "ReportSettings", String.Format("var MinDate = '{0}', MaxDate = '{1}', ReportServer = '{2}';",
+            ConfigurationManager.AppSettings("ReportMinDate"), ConfigurationManager.AppSettings("ReportMaxDate"), ConfigurationManager.AppSettings("ReportServerUrl")), True)
+        btnPreview.Attributes("onclick") = "Preview()"
+        btnClose.Attributes("onclick") = "window.close()"
         Dim reports As DataTable = Execute("SELECT * FROM Reports WHERE ReportId = ?", Request.QueryString("Report"))
         If reports.Rows.Count = 0 Then Return
         Dim report As DataRow = reports.Rows(0)

@@ -1,0 +1,75 @@
+' The page's report script, run in Chromium: the date check, select all, Preview and Close.
+Public Class ReportScriptTests
+    Implements IClassFixture(Of Browser)
+
+    Private ReadOnly Browser As Browser
+
+    Public Sub New(ByVal browser As Browser)
+        Me.Browser = browser
+    End Sub
+
+    <Fact>
+    Public Sub PreviewChecksTheDatesFirst()
+        Browser.Open("CollectionReport")
+        Assert.Equal("Select From Date", Browser.MessageOf("btnPreview"))
+        Browser.Find("txtfrm").SendKeys("06/1x0/2025")
+        Assert.Equal("06/10/2025", Browser.Find("txtfrm").GetAttribute("value"))
+        Browser.Find("txtto").SendKeys("06/01/2025")
+        Assert.Equal("From Date should be less than or equal To Date", Browser.MessageOf("btnPreview"))
+        Assert.Single(Browser.Driver.WindowHandles)
+    End Sub
+
+    <Fact>
+    Public Sub HeaderCheckBoxSelectsAndClearsItsGrid()
+        Browser.Open("GarmentStatusReport")
+        Browser.Driver.FindElement(By.CssSelector("#grdList #ChkSelect")).Click()
+        Assert.Equal("True True True|False False False False", CheckedRows("grdList") & "|" & CheckedRows("grdList1"))
+        Browser.Driver.FindElement(By.CssSelector("#grdList1 #ChkSelect")).Click()
+        Browser.Driver.FindElement(By.CssSelector("#grdList #ChkSelect")).Click()
+        Assert.Equal("False False False|True True True True", CheckedRows("grdList") & "|" & CheckedRows("grdList1"))
+    End Sub
+
+    ' Preview opens the report server with the report and the criteria that the user chose.
+    <Fact>
+    Public Sub PreviewSendsTheChosenCriteria()
+        Browser.Open("CollectionReport")
+        Browser.Find("txtfrm").SendKeys("06/01/2025")
+        Browser.Find("txtto").SendKeys("06/10/2025")
+        Browser.Find("chkPending").Click()
+        Browser.Driver.FindElement(By.CssSelector("#ddlTbl1 option[value=L02]")).Click()
+        Browser.Find("txtValue").SendKeys("B-1024")
+        Browser.Driver.FindElement(By.CssSelector("#ddlTbl2 option[value=C002]")).Click()
+        Assert.Equal("CollectionReport|FromDate=06/01/2025|ToDate=06/10/2025|PendingOnly=false|Location=L02|Booking No=B-1024|Customer=C002",
+            Preview())
+
+        Browser.Open("GarmentStatusReport")
+        Browser.Find("txtValueHide").SendKeys("Grand Hotel")
+        Browser.Driver.FindElement(By.CssSelector("#grdList1 tr:nth-child(3) input")).Click()
+        Browser.Driver.FindElement(By.CssSelector("#grdList1 tr:nth-child(4) input")).Click()
+        Assert.Equal("GarmentStatusReport|Customer Name=Grand Hotel|Barcode=|Location=|Garment Status=WSH,RDY", Preview())
+    End Sub
+
+    <Fact>
+    Public Sub CloseClosesTheWindow()
+        Browser.Open("CollectionReport")
+        Browser.Driver.ExecuteScript("window.open(location.href)")
+        Browser.Driver.SwitchTo().Window(Browser.Driver.WindowHandles(1))
+        Browser.Find("btnClose").Click()
+        Browser.WaitUntil(Function(d) d.WindowHandles.Count = 1)
+    End Sub
+
+    Private Function CheckedRows(ByVal grid As String) As String
+        Return String.Join(" ", Browser.Driver.FindElements(By.CssSelector("#" & grid & " tr + tr input[type=checkbox]")).Select(Function(box) box.Selected))
+    End Function
+
+    ' Clicks Preview and reads what the report server received: the report, then each criterion.
+    Private Function Preview() As String
+        Browser.Find("btnPreview").Click()
+        Browser.WaitUntil(Function(d) d.WindowHandles.Count = 2)
+        Browser.Driver.SwitchTo().Window(Browser.Driver.WindowHandles(1))
+        Browser.WaitUntil(Function(d) d.FindElement(By.Id("report")).Text <> "")
+        Dim rows = Browser.Driver.FindElements(By.CssSelector("#criteria tr")).Select(
+            Function(row) String.Join("=", row.FindElements(By.TagName("td")).Select(Function(cell) cell.Text)))
+        Return Browser.Find("report").Text & "|" & String.Join("|", rows)
+    End Function
+End Class
