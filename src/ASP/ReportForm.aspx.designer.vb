@@ -1086,7 +1086,7 @@ Namespace ASP
             parser.AddParsedSubObject(New LiteralControl("&nbsp;" & vbCrLf & "                                                        "))
             closeButton = __BuildControlbtnClose()
             parser.AddParsedSubObject(closeButton)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(24697, 150, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(24697, 337, True))
             Return pageForm
         End Function
 

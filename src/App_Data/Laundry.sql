@@ -1,5 +1,5 @@
 -- The reports' database: each report's definition (its title and the criteria that its form
--- takes, with the queries that fill its lists), and the lists themselves.
+-- takes, with the queries that fill its lists), the lists themselves, and the reports' schedules.
 CREATE TABLE Reports (
     ReportId TEXT PRIMARY KEY,
     Title TEXT NOT NULL,
@@ -11,6 +11,15 @@ CREATE TABLE Reports (
     Text1Name TEXT,
     Grid1Name TEXT, Grid1Query TEXT,
     Grid2Name TEXT, Grid2Query TEXT
+);
+CREATE TABLE ReportSchedules (
+    ScheduleId INTEGER PRIMARY KEY,
+    ReportId TEXT NOT NULL,
+    ScheduleTime TEXT NOT NULL,
+    RequestUrl TEXT NOT NULL,
+    MailTo TEXT NOT NULL,
+    MailCc TEXT,
+    MailBcc TEXT
 );
 CREATE TABLE Locations (LocationCode TEXT PRIMARY KEY, LocationName TEXT NOT NULL);
 CREATE TABLE Customers (CustomerCode TEXT PRIMARY KEY, CustomerName TEXT NOT NULL);

@@ -329,6 +329,7 @@
                                                         <input id="hidTextBox1" runat="server" style="width: 13px" type="hidden" />
                                                         <input id="btnPreview" runat="server" type="button" value="Preview" class="btnNormal" style="width: 80px" />&nbsp;
                                                         <input id="btnClose" runat="server" type="button" value="Close" class="btnNormal" style="width: 80px" />
+                                                        &nbsp;<input id="btnSchedule" type="button" value="Schedule" class="btnNormal" style="width: 80px" onclick="ShowSchedule(true)" />
                             </td>
                         </tr>
                     </table>

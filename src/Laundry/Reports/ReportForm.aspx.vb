@@ -82,6 +82,13 @@ Public Class Laundry_Reports_ReportForm
         Fill(grdList1, report("Grid2Query"))
     End Sub
 
+    ' Save in the schedule dialog: stores the schedule, tells the user and closes the dialog.
+    Private Sub btnSave_ServerClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnSave.ServerClick
+        Execute("INSERT INTO ReportSchedules (ReportId, ScheduleTime, RequestUrl, MailTo, MailCc, MailBcc) VALUES (?, ?, ?, ?, ?, ?)",
+            Request.QueryString("Report"), txtScheduleTime.Value, txtRequestUrl.Value, txtMailTo.Value, txtMailCc.Value, txtMailBcc.Value)
+        ScriptManager.RegisterStartupScript(UpdatePanel, UpdatePanel.GetType(), "ScheduleSaved", "alertMessage('The schedule is saved.'); ShowSchedule(false);", True)
+    End Sub
+
     Private Shared Sub ShowSection(ByVal section As HtmlGenericControl, ByVal show As Boolean)
         If show Then
             section.Style("display") = "block"

@@ -1,4 +1,5 @@
-// The report criteria form's script: select all in the grids, the report request and Preview.
+// The report criteria form's script: select all in the grids, the report request, Preview and
+// the schedule dialog.
 // MinDate, MaxDate and ReportServer come from the page; the report is the page's own ?Report=.
 
 // The header check boxes of grdList and grdList1: check or clear every row of their grid.
@@ -72,4 +73,42 @@ function Preview() {
     if (request) {
         window.open(request);
     }
+}
+
+// The schedule dialog: opened with the request that Preview would open, hidden by Cancel.
+function ShowSchedule(show) {
+    if (show) {
+        var request = reportRequest();
+        if (!request) {
+            return;
+        }
+        document.getElementById('txtRequestUrl').value = request;
+    }
+    document.getElementById('divSchedule').style.display = show ? 'block' : 'none';
+}
+
+// The schedule time box shows "HH:MM" until the user types a time.
+function FocusText(box) {
+    if (box.value == 'HH:MM') {
+        box.value = '';
+    }
+}
+
+function BlurText(box) {
+    if (box.value == '') {
+        box.value = 'HH:MM';
+    }
+}
+
+// Save needs a 24-hour time (HH:MM) and a Mail To address.
+function schduleValidation() {
+    if (!/^([01][0-9]|2[0-3]):[0-5][0-9]$/.test(valueOf('txtScheduleTime'))) {
+        alertMessage('Enter the Schedule Time as HH:MM, from 00:00 to 23:59');
+        return false;
+    }
+    if (valueOf('txtMailTo').trim() == '') {
+        alertMessage('Enter Mail To');
+        return false;
+    }
+    return true;
 }
