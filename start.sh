@@ -39,4 +39,5 @@ echo $! > "$run/fastcgi.pid"
 nginx -p "$run" -c "$run/nginx.conf" || exit 1
 page="http://127.0.0.1:$PORT/Laundry/Reports/ReportForm.aspx"
 for i in $(seq 60); do curl -sf -o /dev/null "$page" && break; sleep 1; done
+kill -0 $(cat "$run/fastcgi.pid") || { echo "mono-fastcgi-server4 did not start: see $run/fastcgi.log"; exit 1; }
 echo "The site is at $page?Report=CollectionReport"
