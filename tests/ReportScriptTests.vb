@@ -1,4 +1,5 @@
-' The page's report script, run in Chromium: the date check, select all, Preview and Close.
+' The page's report script, run in Chromium: the date check, select all, Preview, Close, and the
+' schedule dialog with Save storing the schedule in the database.
 Public Class ReportScriptTests
     Implements IClassFixture(Of Browser)
 
@@ -58,6 +59,37 @@ Public Class ReportScriptTests
         Browser.WaitUntil(Function(d) d.WindowHandles.Count = 1)
     End Sub
 
+    <Fact>
+    Public Sub SaveStoresAValidScheduleWithPreviewsRequest()
+        Browser.Open("CollectionReport")
+        Browser.Find("txtfrm").SendKeys("06/01/2025")
+        Browser.Find("txtto").SendKeys("06/10/2025")
+        Browser.Find("btnSchedule").Click()
+        Browser.Find("btnCancel").Click()
+        Assert.False(Browser.Find("divSchedule").Displayed)
+        Browser.Find("btnSchedule").Click()
+        Assert.True(Browser.Find("divSchedule").Displayed)
+        Browser.Find("txtScheduleTime").Click()
+        Assert.Equal("", Browser.Find("txtScheduleTime").GetAttribute("value"))
+        Browser.Find("txtMailTo").SendKeys("manager@laundry.example")
+        Assert.Equal("HH:MM", Browser.Find("txtScheduleTime").GetAttribute("value"))
+        Browser.Find("txtScheduleTime").SendKeys("25:00")
+        Dim before As Long = Schedules().Rows.Count
+        Assert.Equal("Enter the Schedule Time as HH:MM, from 00:00 to 23:59", Browser.MessageOf("btnSave"))
+        Assert.Equal(before, Schedules().Rows.Count)
+
+        Browser.Find("txtScheduleTime").Clear()
+        Browser.Find("txtScheduleTime").SendKeys("07:30")
+        Browser.Find("txtMailCc").SendKeys("desk@laundry.example")
+        Assert.Equal("The schedule is saved.", Browser.MessageOf("btnSave"))
+        Browser.WaitUntil(Function(d) Not d.FindElement(By.Id("divSchedule")).Displayed)
+        Dim saved As DataRow = Schedules().Rows(before)
+        Browser.Find("btnPreview").Click()
+        Browser.WaitUntil(Function(d) d.WindowHandles.Count = 2)
+        Assert.Equal({"CollectionReport", "07:30", Browser.Driver.SwitchTo().Window(Browser.Driver.WindowHandles(1)).Url, "manager@laundry.example", "desk@laundry.example", ""},
+            saved.ItemArray.Skip(1).Select(Function(value) value.ToString()).ToArray())
+    End Sub
+
     Private Function CheckedRows(ByVal grid As String) As String
         Return String.Join(" ", Browser.Driver.FindElements(By.CssSelector("#" & grid & " tr + tr input[type=checkbox]")).Select(Function(box) box.Selected))
     End Function
@@ -71,5 +103,14 @@ Public Class ReportScriptTests
         Dim rows = Browser.Driver.FindElements(By.CssSelector("#criteria tr")).Select(
             Function(row) String.Join("=", row.FindElements(By.TagName("td")).Select(Function(cell) cell.Text)))
         Return Browser.Find("report").Text & "|" & String.Join("|", rows)
+    End Function
+
+    Private Shared Function Schedules() As DataTable
+        Dim database As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../src/App_Data/Laundry.db")
+        Using adapter As New Mono.Data.Sqlite.SqliteDataAdapter("SELECT * FROM ReportSchedules ORDER BY ScheduleId", "Data Source=" & database)
+            Dim table As New DataTable()
+            adapter.Fill(table)
+            Return table
+        End Using
     End Function
 End Class
