@@ -265,7 +265,7 @@ Namespace ASP
             list.ApplyStyleSheetSkin(Me)
             list.ID = "ddlTbl1"
             list.Width = New Unit(250.0, UnitType.Pixel)
-            list.TabIndex = CShort(1)
+            list.TabIndex = 1
             Return list
         End Function
 
@@ -303,7 +303,7 @@ Namespace ASP
             list.ApplyStyleSheetSkin(Me)
             list.ID = "ddlTbl2"
             list.Width = New Unit(250.0, UnitType.Pixel)
-            list.TabIndex = CShort(1)
+            list.TabIndex = 1
             Return list
         End Function
 
@@ -668,7 +668,7 @@ Namespace ASP
             grdList = grid
             grid.ApplyStyleSheetSkin(Me)
             grid.ID = "grdList"
-            grid.TabIndex = CShort(3)
+            grid.TabIndex = 3
             grid.CssClass = "grdDetails"
             grid.Width = New Unit(100.0, UnitType.Percentage)
             grid.AutoGenerateColumns = False
@@ -886,7 +886,7 @@ Namespace ASP
             grdList1 = grid
             grid.ApplyStyleSheetSkin(Me)
             grid.ID = "grdList1"
-            grid.TabIndex = CShort(4)
+            grid.TabIndex = 4
             grid.CssClass = "grdDetails"
             grid.Width = New Unit(100.0, UnitType.Percentage)
             grid.AutoGenerateColumns = False
