@@ -579,10 +579,8 @@ Namespace ASP
         End Function
 
         Public Sub __DataBind__control21(ByVal sender As Object, ByVal e As EventArgs)
-            Dim container As DataGridItem
             Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-            container = CType(target.BindingContainer, DataGridItem)
-            target.SetDataBoundString(0, Convert.ToString(GrdHead(), CultureInfo.CurrentCulture))
+            target.SetDataBoundString(0, GrdHead())
         End Sub
 
         <DebuggerNonUserCode()>
@@ -786,10 +784,8 @@ Namespace ASP
         End Function
 
         Public Sub __DataBind__control36(ByVal sender As Object, ByVal e As EventArgs)
-            Dim container As DataGridItem
             Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-            container = CType(target.BindingContainer, DataGridItem)
-            target.SetDataBoundString(0, Convert.ToString(GrdHead2(), CultureInfo.CurrentCulture))
+            target.SetDataBoundString(0, GrdHead2())
         End Sub
 
         <DebuggerNonUserCode()>
