@@ -224,8 +224,7 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control6(ByVal __ctrl As UpdatePanelTriggerCollection)
-            Dim trigger As AsyncPostBackTrigger = __BuildControl__control7()
-            __ctrl.Add(trigger)
+            __ctrl.Add(__BuildControl__control7())
         End Sub
 
         <DebuggerNonUserCode()>
@@ -414,8 +413,7 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control8(ByVal __ctrl As HtmlTableCellCollection)
-            Dim cell As HtmlTableCell = __BuildControl__control9()
-            __ctrl.Add(cell)
+            __ctrl.Add(__BuildControl__control9())
         End Sub
 
         <DebuggerNonUserCode()>
@@ -585,9 +583,8 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control20(ByVal __ctrl As Control)
-            Dim literal As DataBoundLiteralControl = __BuildControl__control21()
             Dim parser As IParserAccessor = __ctrl
-            parser.AddParsedSubObject(literal)
+            parser.AddParsedSubObject(__BuildControl__control21())
         End Sub
 
         <DebuggerNonUserCode()>
@@ -654,10 +651,8 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control13(ByVal __ctrl As DataGridColumnCollection)
-            Dim selectColumn As TemplateColumn = __BuildControl__control14()
-            __ctrl.Add(selectColumn)
-            Dim valueColumn As TemplateColumn = __BuildControl__control19()
-            __ctrl.Add(valueColumn)
+            __ctrl.Add(__BuildControl__control14())
+            __ctrl.Add(__BuildControl__control19())
         End Sub
 
         <DebuggerNonUserCode()>
@@ -790,9 +785,8 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control35(ByVal __ctrl As Control)
-            Dim literal As DataBoundLiteralControl = __BuildControl__control36()
             Dim parser As IParserAccessor = __ctrl
-            parser.AddParsedSubObject(literal)
+            parser.AddParsedSubObject(__BuildControl__control36())
         End Sub
 
         <DebuggerNonUserCode()>
@@ -868,12 +862,9 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control28(ByVal __ctrl As DataGridColumnCollection)
-            Dim selectColumn As TemplateColumn = __BuildControl__control29()
-            __ctrl.Add(selectColumn)
-            Dim itemsColumn As TemplateColumn = __BuildControl__control34()
-            __ctrl.Add(itemsColumn)
-            Dim codeColumn As BoundColumn = __BuildControl__control40()
-            __ctrl.Add(codeColumn)
+            __ctrl.Add(__BuildControl__control29())
+            __ctrl.Add(__BuildControl__control34())
+            __ctrl.Add(__BuildControl__control40())
         End Sub
 
         <DebuggerNonUserCode()>
